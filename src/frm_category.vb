@@ -1,0 +1,26 @@
+Public Class frm_category
+
+    Private Sub Tbl_catsBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
+        Me.Validate()
+        Me.Tbl_catsBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.Jaldalio_DBDataSet)
+
+    End Sub
+
+    Private Sub frm_category_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        ' ClearBeforeFill is set, so filling replaces the table's rows.
+        Me.Tbl_catsTableAdapter.Fill(Me.Jaldalio_DBDataSet.tbl_cats)
+        Me.Tbl_catsTableAdapter.Fill(Me.Jaldalio_DBDataSet.tbl_cats)
+
+    End Sub
+
+    Private Sub Tbl_catsBindingNavigatorSaveItem_Click_1(sender As Object, e As EventArgs) Handles Tbl_catsBindingNavigatorSaveItem.Click
+        ' Validate and EndEdit must run first, so the row still being edited reaches the dataset
+        ' before UpdateAll writes it.
+        Me.Validate()
+        Me.Tbl_catsBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.Jaldalio_DBDataSet)
+
+    End Sub
+End Class

@@ -1,0 +1,25 @@
+Public Class frm_vendors
+
+    Private Sub Tbl_vendorsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Validate()
+        Me.Tbl_vendorsBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.Jaldalio_DBDataSet)
+
+    End Sub
+
+    Private Sub Vendors_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' ClearBeforeFill is set, so each Fill replaces the rows instead of adding to them.
+        Me.Tbl_vendorsTableAdapter.Fill(Me.Jaldalio_DBDataSet.tbl_vendors)
+        Me.Tbl_vendorsTableAdapter.Fill(Me.Jaldalio_DBDataSet.tbl_vendors)
+
+    End Sub
+
+    Private Sub Tbl_vendorsBindingNavigatorSaveItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tbl_vendorsBindingNavigatorSaveItem.Click
+        ' Validate and EndEdit first commit the pending text box or grid edit to the row, or
+        ' UpdateAll would not save it.
+        Me.Validate()
+        Me.Tbl_vendorsBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.Jaldalio_DBDataSet)
+
+    End Sub
+End Class

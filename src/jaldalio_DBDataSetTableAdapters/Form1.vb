@@ -1,0 +1,49 @@
+Namespace jaldalio_DBDataSetTableAdapters
+    Public Class tbl_trasactions_salesTableAdapter
+
+    End Class
+End Namespace
+Public Class Form1
+
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim Tbl_file_addressTableAdapter As New jaldalio_DBDataSetTableAdapters.tbl_file_addressTableAdapter
+        Dim Tbl_file_addressDatatable As jaldalio.jaldalio_DBDataSet.tbl_file_addressDataTable = Tbl_file_addressTableAdapter.GetData
+        Dim aString As String
+
+        aString = Tbl_file_addressDatatable.Rows(0).Item("fileaddress")
+        Dim Column2 As New DataGridViewImageColumn()
+        Dim Iamge As Image = Image.FromFile(aString)
+        Column2.HeaderText = "Image"
+        Column2.Name = "img"
+
+
+    End Sub
+
+    Private Sub Tbl_file_addressDataGridView_Layout(sender As System.Object, e As System.Windows.Forms.LayoutEventArgs)
+    End Sub
+
+    Private Sub Tbl_file_addressDataGridView_RowPrePaint(sender As System.Object, e As System.Windows.Forms.DataGridViewRowPrePaintEventArgs)
+    End Sub
+
+    Private Sub DataRepeater1_ItemCloning(sender As System.Object, e As Microsoft.VisualBasic.PowerPacks.DataRepeaterItemCloneEventArgs)
+
+    End Sub
+
+
+    Private Sub Tbl_catsBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles Tbl_catsBindingNavigatorSaveItem.Click
+        ' Validate first so the focused text box pushes its edited text into the bound row;
+        ' otherwise the last keystrokes are lost.
+        Me.Validate()
+        ' Commits the pending row edit, including a newly added row, into the DataSet so UpdateAll
+        ' sees it.
+        Me.Tbl_catsBindingSource.EndEdit()
+        ' Writes inserts, updates, then deletes, and only for tbl_cats, the one adapter set on the
+        ' manager.
+        Me.TableAdapterManager.UpdateAll(Me.Jaldalio_DBDataSet)
+
+    End Sub
+
+
+End Class

@@ -1,0 +1,7 @@
+CREATE TABLE tbl_sec_users (pk_User INTEGER PRIMARY KEY AUTOINCREMENT, User_name VARCHAR(255), Password VARCHAR(255));
+CREATE TABLE tbl_items (Barcode VARCHAR(255), Item_Description VARCHAR(255), Category VARCHAR(255), pk_items INTEGER PRIMARY KEY AUTOINCREMENT, fk_cat INT, fk2taxcat INT, fk2attributeset_id INT, REFERENCE VARCHAR(255), codetype VARCHAR(255), pricebuy INT, priceselling VARCHAR(255), stockcost INT, stockvolume VARCHAR(255), iscom VARCHAR(255), isscale VARCHAR(255), attributes VARCHAR(255));
+CREATE TABLE tbl_cats (pkcat INTEGER PRIMARY KEY AUTOINCREMENT, categories VARCHAR(255), fk2image INT);
+CREATE TABLE tbl_file_address (pkfiladdress INTEGER PRIMARY KEY AUTOINCREMENT, fileaddress VARCHAR(255), filetype VARCHAR(255), file_form VARCHAR(255), file_record VARCHAR(255), fk_record INT, remarks VARCHAR(255));
+CREATE TABLE tbl_Recipts (ReciptDate DATETIME, ReciptTotal DECIMAL, TableNo VARCHAR(255), Paid VARCHAR(255), ReciptID INTEGER PRIMARY KEY AUTOINCREMENT);
+CREATE TABLE tbl_ReciptDetails (ReciptID INTEGER PRIMARY KEY AUTOINCREMENT, Barcode VARCHAR(255), ItemCount DOUBLE, ItemBuyPrice DOUBLE, ItemSellPrice DOUBLE, Pk_receipt_details INT, fk_receipt INT, fk_Item INT);
+CREATE TABLE tbl_vendors (pk_vendors INTEGER PRIMARY KEY AUTOINCREMENT, vendorname VARCHAR(255), Tel_no VARCHAR(255), Fax_no VARCHAR(255), email VARCHAR(255), Mob_no1 VARCHAR(255), Mob_no2 VARCHAR(255));

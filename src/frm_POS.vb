@@ -81,8 +81,7 @@ Public Class frm_POS
         TextBox1.Focus()
         TextBox2.Text = ""
         TextBox3.Text = ""
-        ' Being a Long, t holds whole units, so a 7.50 line adds 8.
-        Dim t As Long
+        Dim t As Decimal
         For i = 0 To Tbl_trasactions_salesDataGridView.RowCount - 1
 
             t = t + Tbl_trasactions_salesDataGridView.Rows(i).Cells("Tprice").Value

@@ -1,0 +1,61 @@
+Imports System.Globalization
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Each test starts on a fresh database, made from src/jaldalio_DB.sql in a temporary DataDirectory.
+''' </summary>
+Public MustInherit Class TestDatabase
+    Implements IDisposable
+
+    Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "jaldalio-" & Guid.NewGuid().ToString("N"))
+
+    Protected Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
+        Directory.CreateDirectory(folder)
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        ' Under a test host Mono's settings provider reads no jaldalio.exe.config, so its value is set here.
+        Dim config As Configuration.Configuration = Configuration.ConfigurationManager.OpenExeConfiguration(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "jaldalio.exe"))
+        Dim section As Configuration.ClientSettingsSection = config.GetSectionGroup("applicationSettings").Sections("jaldalio.My.MySettings")
+        My.MySettings.Default("jaldalio_DBConnectionString") = section.Settings.Get("jaldalio_DBConnectionString").Value.ValueXml.InnerText
+        Execute(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "jaldalio_DB.sql")))
+    End Sub
+
+    ' Runs one statement with @p0, @p1, ... as parameters; returns the rows it reads.
+    Protected Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Using connection As New SqliteConnection("Data Source=" & Path.Combine(folder, "jaldalio_DB.db"))
+            connection.Open()
+            Dim command As New SqliteCommand(sql, connection)
+            For i As Integer = 0 To values.Length - 1
+                command.Parameters.Add(New SqliteParameter("@p" & i, values(i)))
+            Next
+            Dim table As New DataTable()
+            table.Load(command.ExecuteReader())
+            Return table
+        End Using
+    End Function
+
+    Protected Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
+        Query(sql, values)
+    End Sub
+
+    Protected Function AddItem(ByVal barcode As String, ByVal description As String, ByVal priceselling As String, ByVal pricebuy As Integer) As Integer
+        Execute("INSERT INTO tbl_items (Barcode, Item_Description, priceselling, pricebuy) VALUES (@p0, @p1, @p2, @p3)", barcode, description, priceselling, pricebuy)
+        Return CInt(Query("SELECT MAX(pk_items) FROM tbl_items").Rows(0)(0))
+    End Function
+
+    ' Raises a control's event the way a user's key or the drop-down arrow does.
+    Protected Shared Sub Raise(ByVal control As Control, ByVal onEvent As String, ByVal e As EventArgs)
+        control.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {e})
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            open.Dispose()
+        Next
+        Directory.Delete(folder, True)
+    End Sub
+
+End Class

@@ -25,4 +25,49 @@ Public Class PosTests
         Assert.Equal("", pos.TextBox1.Text)
     End Sub
 
+    <Fact>
+    Public Sub AnUnknownBarcodeAndEnterShowTheErrorLabelAndAddNothing()
+        AddItem("111", "Tea", "2.50", 2)
+        pos.TextBox1.Text = "999"
+        Assert.False(pos.Button1.Enabled)
+        Raise(pos.TextBox1, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Assert.Equal("رقم الباركود خطأ", pos.Label3.Text)
+        Assert.Empty(GridRows())
+    End Sub
+
+    <Fact>
+    Public Sub RemoveItemTakesOutTheSelectedLine()
+        AddItem("111", "Tea", "2.50", 2)
+        AddItem("222", "Milk", "4", 3)
+        pos.TextBox1.Text = "111"
+        pos.TextBox1.Text = "222"
+        pos.Tbl_trasactions_salesDataGridView.ClearSelection()
+        pos.Tbl_trasactions_salesDataGridView.Rows(0).Selected = True
+        pos.Button2.PerformClick()
+        Assert.Equal("222", GridRows().Single().Cells("Barcode").Value)
+    End Sub
+
+    <Fact>
+    Public Sub SpaceSavesTheReceiptAndALinePerGridRowThenClearsTheSale()
+        Dim tea As Integer = AddItem("111", "Tea", "2.50", 2)
+        Dim milk As Integer = AddItem("222", "Milk", "4", 3)
+        pos.TextBox1.Text = "111"
+        pos.TextBox1.Text = "111"
+        pos.TextBox1.Text = "111"
+        pos.TextBox1.Text = "222"
+        Raise(pos.TextBox1, "OnKeyPress", New KeyPressEventArgs(" "c))
+
+        Dim receipt As DataRow = Query("SELECT ReciptID, ReciptDate, ReciptTotal, TableNo, Paid FROM tbl_Recipts").Rows.Cast(Of DataRow)().Single()
+        Assert.Equal(11.5D, CDec(receipt("ReciptTotal")))
+        Assert.Equal(Now.Date, CDate(receipt("ReciptDate")).Date)
+        Assert.Equal("", receipt("TableNo"))
+        Assert.Equal("Yes", receipt("Paid"))
+        Dim lines As DataTable = Query("SELECT Barcode, ItemCount, ItemSellPrice, ItemBuyPrice, fk_receipt, fk_Item FROM tbl_ReciptDetails ORDER BY ReciptID")
+        Assert.Equal(2, lines.Rows.Count)
+        Assert.Equal(New Object() {"111", 3.0, 2.5, 2.0, CInt(receipt("ReciptID")), tea}, lines.Rows(0).ItemArray)
+        Assert.Equal(New Object() {"222", 1.0, 4.0, 3.0, CInt(receipt("ReciptID")), milk}, lines.Rows(1).ItemArray)
+        Assert.Empty(GridRows())
+        Assert.Equal("", pos.TextBox4.Text)
+    End Sub
+
 End Class

@@ -1,5 +1,13 @@
 Public Class frm_category
 
+    Public Shadows Function Validate() As Boolean
+        Return WriteActiveControl(Me)
+    End Function
+
+    Private Sub Tbl_catsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Tbl_catsBindingSource.ListChanged
+        MoveToAddedRow(sender, e)
+    End Sub
+
     Private Sub Tbl_catsBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
         Me.Validate()
         Me.Tbl_catsBindingSource.EndEdit()

@@ -1,5 +1,13 @@
 Public Class frm_Items
 
+    Public Shadows Function Validate() As Boolean
+        Return WriteActiveControl(Me)
+    End Function
+
+    Private Sub TblitemsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TblitemsBindingSource.ListChanged
+        MoveToAddedRow(sender, e)
+    End Sub
+
     Private Sub Items_form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Tbl_file_addressTableAdapter.Fill(Me.Jaldalio_DBDataSet.tbl_file_address)
         Me.Tbl_file_addressTableAdapter.Fill(Me.Jaldalio_DBDataSet.tbl_file_address)

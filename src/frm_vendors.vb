@@ -1,5 +1,13 @@
 Public Class frm_vendors
 
+    Public Shadows Function Validate() As Boolean
+        Return WriteActiveControl(Me)
+    End Function
+
+    Private Sub Tbl_vendorsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Tbl_vendorsBindingSource.ListChanged
+        MoveToAddedRow(sender, e)
+    End Sub
+
     Private Sub Tbl_vendorsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
         Me.Tbl_vendorsBindingSource.EndEdit()

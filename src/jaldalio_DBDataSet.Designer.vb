@@ -935,6 +935,7 @@ Namespace jaldalio_DBDataSetTableAdapters
                 " SELECT pkcat FROM tbl_cats WHERE (pkcat = last_insert_rowid())"
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@categories", Global.System.Data.DbType.String, "categories"))
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@fk2image", Global.System.Data.DbType.Int32, "fk2image"))
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
             Me._adapter.UpdateCommand = New Global.Mono.Data.Sqlite.SqliteCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE tbl_cats SET categories = @categories, fk2image = @fk2image WHERE (pkcat"& _ 
@@ -1060,6 +1061,7 @@ Namespace jaldalio_DBDataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@email", Global.System.Data.DbType.String, "email"))
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Mob_no1", Global.System.Data.DbType.String, "Mob_no1"))
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Mob_no2", Global.System.Data.DbType.String, "Mob_no2"))
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
             Me._adapter.UpdateCommand = New Global.Mono.Data.Sqlite.SqliteCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE tbl_vendors SET vendorname = @vendorname, Tel_no = @Tel_no, Fax_no ="& _ 
@@ -1204,6 +1206,7 @@ Namespace jaldalio_DBDataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@iscom", Global.System.Data.DbType.String, "iscom"))
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@isscale", Global.System.Data.DbType.String, "isscale"))
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@attributes", Global.System.Data.DbType.String, "attributes"))
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
             Me._adapter.UpdateCommand = New Global.Mono.Data.Sqlite.SqliteCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE tbl_items SET Barcode = @Barcode, Item_Description = @Item_Description,"& _ 
@@ -1366,6 +1369,7 @@ Namespace jaldalio_DBDataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@file_record", Global.System.Data.DbType.String, "file_record"))
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@fk_record", Global.System.Data.DbType.Int32, "fk_record"))
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@remarks", Global.System.Data.DbType.String, "remarks"))
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
             Me._adapter.UpdateCommand = New Global.Mono.Data.Sqlite.SqliteCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE tbl_file_address SET fileaddress = @fileaddress, filetype = @filetype,"& _ 
@@ -1501,6 +1505,7 @@ Namespace jaldalio_DBDataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@ReciptTotal", Global.System.Data.DbType.Decimal, "ReciptTotal"))
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@TableNo", Global.System.Data.DbType.String, "TableNo"))
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Paid", Global.System.Data.DbType.String, "Paid"))
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
             Me._adapter.UpdateCommand = New Global.Mono.Data.Sqlite.SqliteCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE tbl_Recipts SET ReciptDate = @ReciptDate, ReciptTotal = @ReciptTotal,"& _ 
@@ -1629,6 +1634,7 @@ Namespace jaldalio_DBDataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@ItemBuyPrice", Global.System.Data.DbType.Double, "ItemBuyPrice"))
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@fk_receipt", Global.System.Data.DbType.Int32, "fk_receipt"))
             Me._adapter.InsertCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@fk_Item", Global.System.Data.DbType.Int32, "fk_Item"))
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
             Me._adapter.UpdateCommand = New Global.Mono.Data.Sqlite.SqliteCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE tbl_ReciptDetails SET Barcode = @Barcode, ItemCount = @ItemCount,"& _ 
@@ -1669,6 +1675,7 @@ Namespace jaldalio_DBDataSetTableAdapters
         
     End Class
     
+
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>

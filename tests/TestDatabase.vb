@@ -51,6 +51,12 @@ Public MustInherit Class TestDatabase
         control.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {e})
     End Sub
 
+    ' Types into a box as a user does: with the focus in it, the form's Validate writes the text to its row.
+    Protected Shared Sub Type(ByVal box As Control, ByVal text As String)
+        box.Focus()
+        box.Text = text
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
             open.Dispose()

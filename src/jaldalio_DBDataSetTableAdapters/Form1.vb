@@ -5,6 +5,14 @@ Namespace jaldalio_DBDataSetTableAdapters
 End Namespace
 Public Class Form1
 
+    Public Shadows Function Validate() As Boolean
+        Return WriteActiveControl(Me)
+    End Function
+
+    Private Sub Tbl_catsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Tbl_catsBindingSource.ListChanged
+        MoveToAddedRow(sender, e)
+    End Sub
+
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 

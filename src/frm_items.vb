@@ -9,6 +9,9 @@ Public Class frm_Items
     End Sub
 
     Private Sub Items_form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's BindingSource drops a DataMember set before its DataSource while the form initializes;
+        ' the Images tab lists the current item's images through this relation.
+        Me.TblitemstblfileaddressBindingSource.DataMember = "tbl_items_tbl_file_address"
         Me.Tbl_file_addressTableAdapter.Fill(Me.Jaldalio_DBDataSet.tbl_file_address)
         Me.Tbl_file_addressTableAdapter.Fill(Me.Jaldalio_DBDataSet.tbl_file_address)
         Me.Tbl_catsTableAdapter.Fill(Me.Jaldalio_DBDataSet.tbl_cats)

@@ -15,11 +15,7 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
     Public Class DataRepeater
         Inherits System.Windows.Forms.Panel
 
-        Private _dataSource As System.Windows.Forms.BindingSource
-        ' Raises Reset when the binding source changes its list, as when its parent moves to another row.
-        Private WithEvents _sourceList As System.ComponentModel.IBindingList
-        ' The rows shown; a row added or removed here builds the copies again.
-        Private WithEvents _rows As System.ComponentModel.IBindingList
+        Private WithEvents _dataSource As System.Windows.Forms.BindingSource
 
         Public ReadOnly Property ItemTemplate As New System.Windows.Forms.Panel()
 
@@ -35,36 +31,27 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
             End Get
             Set(ByVal value As Object)
                 _dataSource = value
-                _sourceList = _dataSource
                 BuildItems()
             End Set
         End Property
 
-        Private Sub ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles _sourceList.ListChanged, _rows.ListChanged
-            ' An edit in place or a change of the list's properties leaves the copies as they are.
+        Private Sub ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles _dataSource.ListChanged
+            ' A new list (another current item), a row added, removed or moved builds the copies again;
+            ' an edit in place or a change of the list's properties leaves them as they are.
             Select Case e.ListChangedType
                 Case System.ComponentModel.ListChangedType.Reset, System.ComponentModel.ListChangedType.ItemAdded, System.ComponentModel.ListChangedType.ItemDeleted, System.ComponentModel.ListChangedType.ItemMoved
                     BuildItems()
             End Select
         End Sub
 
-        ' The rows of the binding source. Where it shows a relation of another binding source's current
-        ' row, Mono's BindingSource.List is the parent's list, so the related rows are read from that row.
-        Private Function RowsOfSource() As System.ComponentModel.IBindingList
-            Dim parent As System.Windows.Forms.BindingSource = TryCast(_dataSource.DataSource, System.Windows.Forms.BindingSource)
-            If parent Is Nothing OrElse String.IsNullOrEmpty(_dataSource.DataMember) Then Return _dataSource
-            If parent.Current Is Nothing Then Return Nothing
-            Return System.Windows.Forms.ListBindingHelper.GetListItemProperties(parent).Find(_dataSource.DataMember, True).GetValue(parent.Current)
-        End Function
-
         Private Sub BuildItems()
             For Each old As System.Windows.Forms.Control In Me.Controls.Cast(Of System.Windows.Forms.Control)().ToList()
                 old.Dispose()
             Next
-            _rows = If(_dataSource Is Nothing, Nothing, RowsOfSource())
-            If _rows Is Nothing Then Exit Sub
+            If _dataSource Is Nothing Then Exit Sub
+            Dim rows As System.Collections.IList = _dataSource.List
             Dim size As System.Drawing.Size = ItemTemplate.Size
-            For i As Integer = 0 To _rows.Count - 1
+            For i As Integer = 0 To rows.Count - 1
                 ' Each copy has a binding context of its own, whose position over the rows is its row.
                 Dim item As New System.Windows.Forms.Panel()
                 item.BindingContext = New System.Windows.Forms.BindingContext()
@@ -74,31 +61,32 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
                 Else
                     item.Location = New System.Drawing.Point(0, i * size.Height)
                 End If
-                Dim position As System.Windows.Forms.BindingManagerBase = item.BindingContext(_rows)
-                For Each template As System.Windows.Forms.Control In ItemTemplate.Controls
-                    item.Controls.Add(CopyOf(template, _rows, position))
-                Next
+                Dim position As System.Windows.Forms.BindingManagerBase = item.BindingContext(rows)
                 position.Position = i
                 Me.Controls.Add(item)
+                For Each template As System.Windows.Forms.Control In ItemTemplate.Controls
+                    Dim copy As System.Windows.Forms.Control = CopyOf(template)
+                    ' Bound once it stands in its item, so that each value is pushed to it once.
+                    item.Controls.Add(copy)
+                    For Each b As System.Windows.Forms.Binding In template.DataBindings
+                        Dim own As New System.Windows.Forms.Binding(b.PropertyName, rows, b.BindingMemberInfo.BindingField, b.FormattingEnabled)
+                        ' The value typed in a copy is written to its row at once, where the form's Save finds it.
+                        AddHandler own.BindingComplete, Sub(sender As Object, e As System.Windows.Forms.BindingCompleteEventArgs)
+                                                            If e.BindingCompleteContext = System.Windows.Forms.BindingCompleteContext.DataSourceUpdate Then position.EndCurrentEdit()
+                                                        End Sub
+                        copy.DataBindings.Add(own)
+                    Next
+                Next
             Next
         End Sub
 
-        ' A new control of the template's type with the template's set properties, its bindings
-        ' pointed at the rows through the copy's own position.
-        Private Shared Function CopyOf(ByVal template As System.Windows.Forms.Control, ByVal rows As System.Collections.IList, ByVal position As System.Windows.Forms.BindingManagerBase) As System.Windows.Forms.Control
+        ' A new control of the template's type with the template's set properties.
+        Private Shared Function CopyOf(ByVal template As System.Windows.Forms.Control) As System.Windows.Forms.Control
             Dim copy As System.Windows.Forms.Control = CType(System.Activator.CreateInstance(template.GetType()), System.Windows.Forms.Control)
             For Each p As System.ComponentModel.PropertyDescriptor In System.ComponentModel.TypeDescriptor.GetProperties(template)
                 If Not p.IsReadOnly AndAlso p.SerializationVisibility = System.ComponentModel.DesignerSerializationVisibility.Visible AndAlso p.ShouldSerializeValue(template) Then
                     p.SetValue(copy, p.GetValue(template))
                 End If
-            Next
-            For Each b As System.Windows.Forms.Binding In template.DataBindings
-                Dim own As New System.Windows.Forms.Binding(b.PropertyName, rows, b.BindingMemberInfo.BindingField, b.FormattingEnabled)
-                ' The value typed in a copy is written to its row at once, where the form's Save finds it.
-                AddHandler own.BindingComplete, Sub(sender As Object, e As System.Windows.Forms.BindingCompleteEventArgs)
-                                                    If e.BindingCompleteContext = System.Windows.Forms.BindingCompleteContext.DataSourceUpdate Then position.EndCurrentEdit()
-                                                End Sub
-                copy.DataBindings.Add(own)
             Next
             Return copy
         End Function

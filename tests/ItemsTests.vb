@@ -38,4 +38,51 @@ Public Class ItemsTests
         Assert.Equal(New Object() {"222", "Whole milk"}, Query("SELECT Barcode, Item_Description FROM tbl_items").Rows.Cast(Of DataRow)().Single().ItemArray)
     End Sub
 
+    ' Answers the next open-file dialog as a user does: the file's path typed into its name box, then Open.
+    Private Shared Sub AnswerOpenDialog(ByVal file As String)
+        Dim timer As New Timer() With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                   If dialog Is Nothing Then Return
+                                   timer.Dispose()
+                                   Dim controls As List(Of Control) = AllControls(dialog)
+                                   controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                   controls.OfType(Of Button)().First(Function(b) b.Text.Contains("Open")).PerformClick()
+                               End Sub
+        timer.Start()
+    End Sub
+
+    Private Shared Function AllControls(ByVal parent As Control) As List(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) AllControls(c).Prepend(c)).ToList()
+    End Function
+
+    <Fact>
+    Public Sub UploadedImagesShowSideBySideUnderTheirItemAndARemarkTypedUnderOneIsSaved()
+        Dim tea As Integer = AddItem("111", "Tea", "2.50", 2)
+        AddItem("222", "Milk", "4", 3)
+        Dim files As New List(Of String)
+        For Each name As String In {"a.png", "b.png"}
+            files.Add(Path.Combine(folder, name))
+            Using picture As New Drawing.Bitmap(4, 4)
+                picture.Save(files.Last(), Drawing.Imaging.ImageFormat.Png)
+            End Using
+        Next
+        Dim items As frm_Items = OpenItems()
+        For Each file As String In files
+            AnswerOpenDialog(file)
+            items.Button1.PerformClick()
+        Next
+        Assert.Equal(New Object() {files(0), "image", "itemform", "", tea, ""}, Query("SELECT fileaddress, filetype, file_form, file_record, fk_record, remarks FROM tbl_file_address ORDER BY pkfiladdress").Rows(0).ItemArray)
+
+        Dim copies As List(Of Control) = items.DataRepeater1.Controls.Cast(Of Control)().ToList()
+        Assert.Equal(files, copies.Select(Function(c) c.Controls.OfType(Of PictureBox)().Single().ImageLocation))
+        Assert.True(copies(1).Left >= copies(0).Right)
+        Type(copies(1).Controls.OfType(Of TextBox)().Single(), "label side")
+        items.SaveToolStripButton.PerformClick()
+        Assert.Equal(New Object() {"", "label side"}, Query("SELECT remarks FROM tbl_file_address ORDER BY pkfiladdress").Rows.Cast(Of DataRow)().Select(Function(r) r(0)))
+
+        items.TblitemsBindingSource.Position = 1
+        Assert.Empty(items.DataRepeater1.Controls)
+    End Sub
+
 End Class

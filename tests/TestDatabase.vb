@@ -10,7 +10,7 @@ Imports Mono.Data.Sqlite
 Public MustInherit Class TestDatabase
     Implements IDisposable
 
-    Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "jaldalio-" & Guid.NewGuid().ToString("N"))
+    Protected ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "jaldalio-" & Guid.NewGuid().ToString("N"))
 
     Protected Sub New()
         Threading.Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture

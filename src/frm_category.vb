@@ -17,6 +17,9 @@ Public Class frm_category
 
     Private Sub frm_category_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
+        ' Mono's DataGridView holds an added row open for its new-entry row, and a Fill then leaves the
+        ' grid empty; new categories come from the navigator's Add new.
+        Me.Tbl_catsDataGridView.AllowUserToAddRows = False
         ' ClearBeforeFill is set, so filling replaces the table's rows.
         Me.Tbl_catsTableAdapter.Fill(Me.Jaldalio_DBDataSet.tbl_cats)
         Me.Tbl_catsTableAdapter.Fill(Me.Jaldalio_DBDataSet.tbl_cats)

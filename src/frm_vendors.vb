@@ -16,6 +16,9 @@ Public Class frm_vendors
     End Sub
 
     Private Sub Vendors_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's DataGridView holds an added row open for its new-entry row, and a Fill then leaves the
+        ' grid empty; new vendors come from the navigator's Add new.
+        Me.Tbl_vendorsDataGridView.AllowUserToAddRows = False
         ' ClearBeforeFill is set, so each Fill replaces the rows instead of adding to them.
         Me.Tbl_vendorsTableAdapter.Fill(Me.Jaldalio_DBDataSet.tbl_vendors)
         Me.Tbl_vendorsTableAdapter.Fill(Me.Jaldalio_DBDataSet.tbl_vendors)

@@ -1,0 +1,90 @@
+Public Class DataFormsTests
+    Inherits TestDatabase
+
+    Private Function Categories() As String()
+        Return Query("SELECT categories FROM tbl_cats ORDER BY pkcat").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub CategoriesFormListsAndSavesAnAddAnEditAndADelete()
+        Execute("INSERT INTO tbl_cats (categories) VALUES ('Drinks'), ('Food')")
+        Dim cats As New frm_category()
+        cats.Show()
+        Assert.Equal(2, cats.Tbl_catsDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+        Assert.Equal("Drinks", cats.CategoriesTextBox.Text)
+        Type(cats.CategoriesTextBox, "Hot drinks")
+        cats.Tbl_catsBindingNavigatorSaveItem.PerformClick()
+        cats.BindingNavigatorAddNewItem.PerformClick()
+        Type(cats.CategoriesTextBox, "Sweets")
+        cats.Tbl_catsBindingNavigatorSaveItem.PerformClick()
+        cats.Close()
+        Assert.Equal({"Hot drinks", "Food", "Sweets"}, Categories())
+
+        cats = New frm_category()
+        cats.Show()
+        cats.Tbl_catsBindingSource.Position = 1
+        cats.BindingNavigatorDeleteItem.PerformClick()
+        cats.Tbl_catsBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"Hot drinks", "Sweets"}, Categories())
+    End Sub
+
+    <Fact>
+    Public Sub Form1SavesACategoryAddedAndThenEdited()
+        Dim form As New Form1()
+        form.Show()
+        form.BindingNavigatorAddNewItem.PerformClick()
+        Type(form.CategoriesTextBox, "Drinks")
+        form.Tbl_catsBindingNavigatorSaveItem.PerformClick()
+        Type(form.CategoriesTextBox, "Hot drinks")
+        form.Tbl_catsBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"Hot drinks"}, Categories())
+    End Sub
+
+    <Fact>
+    Public Sub VendorsFormShowsAndSavesAnAddAnEditAndADelete()
+        Execute("INSERT INTO tbl_vendors (vendorname, Tel_no) VALUES ('Nile Trading', '111')")
+        Dim vendors As New frm_vendors()
+        vendors.Show()
+        Assert.Equal("Nile Trading", vendors.Tbl_vendorsDataGridView.Rows(0).Cells(1).Value)
+        Assert.Equal("111", vendors.Tel_noTextBox.Text)
+        vendors.BindingNavigatorAddNewItem.PerformClick()
+        Type(vendors.VendornameTextBox, "Delta Foods")
+        Type(vendors.EmailTextBox, "sales@delta.example")
+        Type(vendors.Mob_no2TextBox, "0100")
+        vendors.Tbl_vendorsBindingNavigatorSaveItem.PerformClick()
+        vendors.Close()
+        Assert.Equal(New Object() {"Delta Foods", DBNull.Value, "sales@delta.example", "0100"}, Query("SELECT vendorname, Tel_no, email, Mob_no2 FROM tbl_vendors WHERE vendorname = 'Delta Foods'").Rows(0).ItemArray)
+
+        vendors = New frm_vendors()
+        vendors.Show()
+        Type(vendors.Tel_noTextBox, "222")
+        vendors.Tbl_vendorsBindingNavigatorSaveItem.PerformClick()
+        vendors.Tbl_vendorsBindingSource.Position = 1
+        vendors.BindingNavigatorDeleteItem.PerformClick()
+        vendors.Tbl_vendorsBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(New Object() {"Nile Trading", "222"}, Query("SELECT vendorname, Tel_no FROM tbl_vendors").Rows.Cast(Of DataRow)().Single().ItemArray)
+    End Sub
+
+    <Fact>
+    Public Sub ThePlusButtonOpensCategoriesAndTheDropDownThenOffersTheNewOne()
+        Dim items As New frm_Items()
+        items.Show()
+        items.Button2.PerformClick()
+        Dim cats As frm_category = Application.OpenForms.OfType(Of frm_category)().Single()
+        Assert.True(cats.Visible)
+        cats.BindingNavigatorAddNewItem.PerformClick()
+        Type(cats.CategoriesTextBox, "Sweets")
+        cats.Tbl_catsBindingNavigatorSaveItem.PerformClick()
+        Assert.Empty(items.ComboBox1.Items)
+        Raise(items.ComboBox1, "OnDropDown", EventArgs.Empty)
+        Assert.Equal({"Sweets"}, items.ComboBox1.Items.Cast(Of Object)().Select(Function(c) items.ComboBox1.GetItemText(c)))
+    End Sub
+
+    <Fact>
+    Public Sub UploadfilesOpensWithItsControls()
+        Dim form As New uploadfiles()
+        form.Show()
+        Assert.All(New Control() {form.txtInput, form.pictBarcode, form.Button1, form.txtWeight, form.Button2}, Sub(c) Assert.True(c.Visible))
+    End Sub
+
+End Class

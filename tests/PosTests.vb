@@ -51,13 +51,14 @@ Public Class PosTests
     Public Sub SpaceSavesTheReceiptAndALinePerGridRowThenClearsTheSale()
         Dim tea As Integer = AddItem("111", "Tea", "2.50", 2)
         Dim milk As Integer = AddItem("222", "Milk", "4", 3)
+        Execute("INSERT INTO tbl_Recipts (ReciptTotal, TableNo, Paid) VALUES (1, 'T1', 'No')")
         pos.TextBox1.Text = "111"
         pos.TextBox1.Text = "111"
         pos.TextBox1.Text = "111"
         pos.TextBox1.Text = "222"
         Raise(pos.TextBox1, "OnKeyPress", New KeyPressEventArgs(" "c))
 
-        Dim receipt As DataRow = Query("SELECT ReciptID, ReciptDate, ReciptTotal, TableNo, Paid FROM tbl_Recipts").Rows.Cast(Of DataRow)().Single()
+        Dim receipt As DataRow = Query("SELECT ReciptID, ReciptDate, ReciptTotal, TableNo, Paid FROM tbl_Recipts WHERE ReciptID > 1").Rows.Cast(Of DataRow)().Single()
         Assert.Equal(11.5D, CDec(receipt("ReciptTotal")))
         Assert.Equal(Now.Date, CDate(receipt("ReciptDate")).Date)
         Assert.Equal("", receipt("TableNo"))

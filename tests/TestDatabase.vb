@@ -23,7 +23,7 @@ Public MustInherit Class TestDatabase
         Execute(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "jaldalio_DB.sql")))
     End Sub
 
-    ' Runs one statement with @p0, @p1, ... as parameters; returns the rows it reads.
+    ' Runs the SQL with @p0, @p1, ... as parameters; returns the rows it reads.
     Protected Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
         Using connection As New SqliteConnection("Data Source=" & Path.Combine(folder, "jaldalio_DB.db"))
             connection.Open()

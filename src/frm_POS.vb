@@ -4,7 +4,7 @@ Public Class frm_POS
 
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         If e.KeyChar = Chr(13) Then Button1_Click(Nothing, Nothing)
-        If e.KeyChar = Chr(32) Then Button3_Click(Nothing, Nothing)
+        If e.KeyChar = Chr(32) Then Button3_Click(Nothing, Nothing) : e.Handled = True
 
     End Sub
 
@@ -81,8 +81,13 @@ Public Class frm_POS
         TextBox1.Focus()
         TextBox2.Text = ""
         TextBox3.Text = ""
+        ShowTotal()
+    End Sub
+
+    ' The total box shows the sum of the line totals.
+    Private Sub ShowTotal()
         Dim t As Decimal
-        For i = 0 To Tbl_trasactions_salesDataGridView.RowCount - 1
+        For i As Integer = 0 To Tbl_trasactions_salesDataGridView.RowCount - 1
 
             t = t + Tbl_trasactions_salesDataGridView.Rows(i).Cells("Tprice").Value
         Next
@@ -92,6 +97,7 @@ Public Class frm_POS
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Tbl_trasactions_salesDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Tbl_trasactions_salesDataGridView.Rows.Remove(Tbl_trasactions_salesDataGridView.SelectedRows(0))
+        ShowTotal()
 
 
     End Sub

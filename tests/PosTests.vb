@@ -30,21 +30,25 @@ Public Class PosTests
         AddItem("111", "Tea", "2.50", 2)
         pos.TextBox1.Text = "999"
         Assert.False(pos.Button1.Enabled)
-        Raise(pos.TextBox1, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Press(pos.TextBox1, Keys.Return)
         Assert.Equal("رقم الباركود خطأ", pos.Label3.Text)
         Assert.Empty(GridRows())
     End Sub
 
     <Fact>
-    Public Sub RemoveItemTakesOutTheSelectedLine()
+    Public Sub RemoveItemTakesOutTheSelectedLineAndTheTotalAndTheSavedReceiptFollow()
         AddItem("111", "Tea", "2.50", 2)
-        AddItem("222", "Milk", "4", 3)
-        pos.TextBox1.Text = "111"
-        pos.TextBox1.Text = "222"
+        AddItem("222", "Milk", "4.75", 3)
+        For Each barcode As String In {"111", "111", "111", "222"}
+            pos.TextBox1.Text = barcode
+        Next
         pos.Tbl_trasactions_salesDataGridView.ClearSelection()
-        pos.Tbl_trasactions_salesDataGridView.Rows(0).Selected = True
+        pos.Tbl_trasactions_salesDataGridView.Rows(1).Selected = True
         pos.Button2.PerformClick()
-        Assert.Equal("222", GridRows().Single().Cells("Barcode").Value)
+        Assert.Equal("111", GridRows().Single().Cells("Barcode").Value)
+        Assert.Equal("7.5", pos.TextBox4.Text)
+        pos.Button3.PerformClick()
+        Assert.Equal(7.5D, CDec(Query("SELECT ReciptTotal FROM tbl_Recipts").Rows(0)(0)))
     End Sub
 
     <Fact>
@@ -56,7 +60,7 @@ Public Class PosTests
         pos.TextBox1.Text = "111"
         pos.TextBox1.Text = "111"
         pos.TextBox1.Text = "222"
-        Raise(pos.TextBox1, "OnKeyPress", New KeyPressEventArgs(" "c))
+        Press(pos.TextBox1, Keys.Space)
 
         Dim receipt As DataRow = Query("SELECT ReciptID, ReciptDate, ReciptTotal, TableNo, Paid FROM tbl_Recipts WHERE ReciptID > 1").Rows.Cast(Of DataRow)().Single()
         Assert.Equal(11.5D, CDec(receipt("ReciptTotal")))
@@ -69,6 +73,10 @@ Public Class PosTests
         Assert.Equal(New Object() {"222", 1.0, 4.0, 3.0, CInt(receipt("ReciptID")), milk}, lines.Rows(1).ItemArray)
         Assert.Empty(GridRows())
         Assert.Equal("", pos.TextBox4.Text)
+
+        ' The Space is not left in the box, so the next scan finds its item.
+        Press(pos.TextBox1, Keys.D2, Keys.D2, Keys.D2)
+        Assert.Equal("Milk", GridRows().Single().Cells("Product_Decs").Value)
     End Sub
 
 End Class

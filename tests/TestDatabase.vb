@@ -51,6 +51,30 @@ Public MustInherit Class TestDatabase
         control.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {e})
     End Sub
 
+    ' Hands a window message to a control as the message loop does: first to its key preprocessing, then to it.
+    Private Shared Sub Send(ByVal control As Control, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer)
+        Dim m As Message = Message.Create(control.Handle, msg, New IntPtr(wParam), New IntPtr(lParam))
+        If control.PreProcessControlMessage(m) = PreProcessControlState.MessageProcessed Then Return
+        control.GetType().GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {m})
+        ' A key that no control took as a command goes on as the character it types.
+        If msg = &H100 Then Send(control, &H102, wParam, lParam)
+    End Sub
+
+    ' Presses keys in the focused control, as the keyboard does.
+    Protected Shared Sub Press(ByVal control As Control, ByVal ParamArray keys() As Keys)
+        For Each key As Keys In keys
+            Send(control, &H100, key, 0)
+        Next
+    End Sub
+
+    ' Clicks a toolbar button with the mouse: over it, down and up.
+    Protected Shared Sub Click(ByVal item As ToolStripItem)
+        Dim at As Integer = (item.Bounds.Top + 5) << 16 Or (item.Bounds.Left + 5)
+        For Each msg As Integer In {&H200, &H201, &H202}
+            Send(item.Owner, msg, If(msg = &H201, 1, 0), at)
+        Next
+    End Sub
+
     ' Types into a box as a user does: with the focus in it, the form's Validate writes the text to its row.
     Protected Shared Sub Type(ByVal box As Control, ByVal text As String)
         box.Focus()

@@ -1,12 +1,17 @@
-' Two things that Windows Forms does and Mono's Windows Forms does not, on which the forms' Add new
-' and Save rest. Each form's Validate and its binding source's ListChanged hand on to these.
+' What Windows Forms does and Mono's Windows Forms does not, on which the forms' Add new, Save and moves
+' from row to row rest. Each form's Validate, its navigator's ItemClicked and its binding source's
+' ListChanged hand on to these.
 Module MonoBindings
 
-    ' Mono's ContainerControl.Validate validates nothing, so the value still in the focused box would
-    ' not reach its row before Save: it is written here.
+    ' Mono's ContainerControl.Validate validates nothing, and Mono's CurrencyManager writes nothing before it
+    ' moves to another row, so the value still in the focused box or grid cell would not reach its row before
+    ' Save or a move: it is written here.
     Friend Function WriteActiveControl(ByVal form As ContainerControl) As Boolean
-        If form.ActiveControl IsNot Nothing Then
-            For Each b As Binding In form.ActiveControl.DataBindings
+        Dim active As Control = form.ActiveControl
+        If TypeOf active Is IDataGridViewEditingControl Then active = CType(active, IDataGridViewEditingControl).EditingControlDataGridView
+        If TypeOf active Is DataGridView Then CType(active, DataGridView).EndEdit()
+        If active IsNot Nothing Then
+            For Each b As Binding In active.DataBindings
                 b.WriteValue()
             Next
         End If
@@ -14,9 +19,19 @@ Module MonoBindings
     End Function
 
     ' Mono's BindingSource.AddNew leaves Position on the row that was current; here it moves to the new row.
-    Friend Sub MoveToAddedRow(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+    ' Mono's DataView raises ItemAdded again when the added row is committed, for which Mono's DataGridView adds
+    ' a blank row: a Reset, once the grid is done with the event at hand, builds the grid's rows again.
+    ' And when the current row changes (as a grid cell is committed), Mono's CurrencyManager does not show its
+    ' new values in the bound controls: they are read here.
+    Friend Sub FollowListChange(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         Dim source As BindingSource = sender
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso source(e.NewIndex).IsNew Then source.Position = e.NewIndex
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            If source(e.NewIndex).IsNew Then source.Position = e.NewIndex Else Threading.SynchronizationContext.Current.Post(Sub(state) source.ResetBindings(False), Nothing)
+        ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged AndAlso e.NewIndex = source.Position Then
+            For Each b As Binding In source.CurrencyManager.Bindings
+                b.ReadValue()
+            Next
+        End If
     End Sub
 
 End Module

@@ -5,7 +5,11 @@ Public Class frm_category
     End Function
 
     Private Sub Tbl_catsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Tbl_catsBindingSource.ListChanged
-        MoveToAddedRow(sender, e)
+        FollowListChange(sender, e)
+    End Sub
+
+    Private Sub Tbl_catsBindingNavigator_ItemClicked(ByVal sender As Object, ByVal e As ToolStripItemClickedEventArgs) Handles Tbl_catsBindingNavigator.ItemClicked
+        Me.Validate()
     End Sub
 
     Private Sub Tbl_catsBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)

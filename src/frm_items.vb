@@ -5,7 +5,11 @@ Public Class frm_Items
     End Function
 
     Private Sub TblitemsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TblitemsBindingSource.ListChanged
-        MoveToAddedRow(sender, e)
+        FollowListChange(sender, e)
+    End Sub
+
+    Private Sub BindingNavigator1_ItemClicked(ByVal sender As Object, ByVal e As ToolStripItemClickedEventArgs) Handles BindingNavigator1.ItemClicked
+        Me.Validate()
     End Sub
 
     Private Sub Items_form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -28,6 +32,9 @@ Public Class frm_Items
         ' Only item and file-address changes are written. No categories adapter is set on the
         ' manager.
         Me.TableAdapterManager.UpdateAll(Me.Jaldalio_DBDataSet)
+        ' Save reads a new item's key back, and Mono's binding source lists the item's images again only when
+        ' the position changes; ending its initialization lists them for the key the item has now.
+        CType(Me.TblitemstblfileaddressBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Button1.Enabled = True
     End Sub
 

@@ -5,7 +5,11 @@ Public Class frm_vendors
     End Function
 
     Private Sub Tbl_vendorsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Tbl_vendorsBindingSource.ListChanged
-        MoveToAddedRow(sender, e)
+        FollowListChange(sender, e)
+    End Sub
+
+    Private Sub Tbl_vendorsBindingNavigator_ItemClicked(ByVal sender As Object, ByVal e As ToolStripItemClickedEventArgs) Handles Tbl_vendorsBindingNavigator.ItemClicked
+        Me.Validate()
     End Sub
 
     Private Sub Tbl_vendorsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -14,18 +14,51 @@ Public Class DataFormsTests
         Assert.Equal("Drinks", cats.CategoriesTextBox.Text)
         Type(cats.CategoriesTextBox, "Hot drinks")
         cats.Tbl_catsBindingNavigatorSaveItem.PerformClick()
-        cats.BindingNavigatorAddNewItem.PerformClick()
-        Type(cats.CategoriesTextBox, "Sweets")
-        cats.Tbl_catsBindingNavigatorSaveItem.PerformClick()
+        For Each added As String In {"Sweets", "Nuts"}
+            cats.BindingNavigatorAddNewItem.PerformClick()
+            Type(cats.CategoriesTextBox, added)
+            cats.Tbl_catsBindingNavigatorSaveItem.PerformClick()
+        Next
+        Application.DoEvents()
+        Assert.Equal(4, cats.Tbl_catsDataGridView.Rows.Count)
         cats.Close()
-        Assert.Equal({"Hot drinks", "Food", "Sweets"}, Categories())
+        Assert.Equal({"Hot drinks", "Food", "Sweets", "Nuts"}, Categories())
 
         cats = New frm_category()
         cats.Show()
         cats.Tbl_catsBindingSource.Position = 1
         cats.BindingNavigatorDeleteItem.PerformClick()
         cats.Tbl_catsBindingNavigatorSaveItem.PerformClick()
-        Assert.Equal({"Hot drinks", "Sweets"}, Categories())
+        Assert.Equal({"Hot drinks", "Sweets", "Nuts"}, Categories())
+    End Sub
+
+    ' Edits a grid cell as a user does: the cell made current, its editor opened and typed in.
+    Private Shared Sub EditCell(ByVal grid As DataGridView, ByVal row As Integer, ByVal text As String)
+        grid.CurrentCell = grid.Rows(row).Cells(1)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+    End Sub
+
+    ' The second row's cell edited and left with Enter, then the first row's edited and Save clicked while in it.
+    Private Shared Sub EditCellsAndSave(ByVal grid As DataGridView, ByVal save As ToolStripItem, ByVal first As String, ByVal second As String)
+        EditCell(grid, 1, second)
+        Press(grid.EditingControl, Keys.Return)
+        EditCell(grid, 0, first)
+        Click(save)
+    End Sub
+
+    <Fact>
+    Public Sub GridCellsLeftWithEnterOrStillInEditWhenSaveIsClickedAreSaved()
+        Execute("INSERT INTO tbl_cats (categories) VALUES ('Drinks'), ('Food')")
+        Execute("INSERT INTO tbl_vendors (vendorname) VALUES ('Nile Trading'), ('Delta Foods')")
+        Dim cats As New frm_category()
+        cats.Show()
+        EditCellsAndSave(cats.Tbl_catsDataGridView, cats.Tbl_catsBindingNavigatorSaveItem, "Tea", "Sweets")
+        Assert.Equal({"Tea", "Sweets"}, Categories())
+        Dim vendors As New frm_vendors()
+        vendors.Show()
+        EditCellsAndSave(vendors.Tbl_vendorsDataGridView, vendors.Tbl_vendorsBindingNavigatorSaveItem, "Nile", "Delta")
+        Assert.Equal({"Nile", "Delta"}, Query("SELECT vendorname FROM tbl_vendors ORDER BY pk_vendors").Rows.Cast(Of DataRow)().Select(Function(r) r(0)))
     End Sub
 
     <Fact>
@@ -52,6 +85,11 @@ Public Class DataFormsTests
         Type(vendors.EmailTextBox, "sales@delta.example")
         Type(vendors.Mob_no2TextBox, "0100")
         vendors.Tbl_vendorsBindingNavigatorSaveItem.PerformClick()
+        vendors.BindingNavigatorAddNewItem.PerformClick()
+        Type(vendors.VendornameTextBox, "Cairo Supply")
+        vendors.Tbl_vendorsBindingNavigatorSaveItem.PerformClick()
+        Application.DoEvents()
+        Assert.Equal(3, vendors.Tbl_vendorsDataGridView.Rows.Count)
         vendors.Close()
         Assert.Equal(New Object() {"Delta Foods", DBNull.Value, "sales@delta.example", "0100"}, Query("SELECT vendorname, Tel_no, email, Mob_no2 FROM tbl_vendors WHERE vendorname = 'Delta Foods'").Rows(0).ItemArray)
 
@@ -62,7 +100,7 @@ Public Class DataFormsTests
         vendors.Tbl_vendorsBindingSource.Position = 1
         vendors.BindingNavigatorDeleteItem.PerformClick()
         vendors.Tbl_vendorsBindingNavigatorSaveItem.PerformClick()
-        Assert.Equal(New Object() {"Nile Trading", "222"}, Query("SELECT vendorname, Tel_no FROM tbl_vendors").Rows.Cast(Of DataRow)().Single().ItemArray)
+        Assert.Equal({"Nile Trading|222", "Cairo Supply|"}, Query("SELECT vendorname || '|' || IFNULL(Tel_no, '') FROM tbl_vendors").Rows.Cast(Of DataRow)().Select(Function(r) r(0)))
     End Sub
 
     <Fact>

@@ -31,11 +31,15 @@ Public Class ItemsTests
         items.TblitemsBindingSource.Position = 1
         Type(items.Item_DescriptionTextBox, "Whole milk")
         items.SaveToolStripButton.PerformClick()
+        ' A price typed and followed by a move to another row is kept.
+        Type(items.PricesellingTextBox, "4.5")
+        Click(items.BindingNavigatorMovePreviousItem)
+        Click(items.SaveToolStripButton)
         items.TblitemsBindingSource.Position = 0
         items.BindingNavigatorDeleteItem.PerformClick()
         items.SaveToolStripButton.PerformClick()
         items.Close()
-        Assert.Equal(New Object() {"222", "Whole milk"}, Query("SELECT Barcode, Item_Description FROM tbl_items").Rows.Cast(Of DataRow)().Single().ItemArray)
+        Assert.Equal(New Object() {"222", "Whole milk", "4.5"}, Query("SELECT Barcode, Item_Description, priceselling FROM tbl_items").Rows.Cast(Of DataRow)().Single().ItemArray)
     End Sub
 
     ' Answers the next open-file dialog as a user does: the file's path typed into its name box, then Open.
@@ -58,7 +62,6 @@ Public Class ItemsTests
 
     <Fact>
     Public Sub UploadedImagesShowSideBySideUnderTheirItemAndARemarkTypedUnderOneIsSaved()
-        Dim tea As Integer = AddItem("111", "Tea", "2.50", 2)
         AddItem("222", "Milk", "4", 3)
         Dim files As New List(Of String)
         For Each name As String In {"a.png", "b.png"}
@@ -68,11 +71,21 @@ Public Class ItemsTests
             End Using
         Next
         Dim items As frm_Items = OpenItems()
+        items.BindingNavigatorAddNewItem.PerformClick()
+        Type(items.BarcodeTextBox, "444")
+        Type(items.Item_DescriptionTextBox, "Juice")
+        Type(items.PricesellingTextBox, "3.5")
+        ' Looked at Milk again before saving: the new item is committed then, and its key comes with Save.
+        Click(items.BindingNavigatorMovePreviousItem)
+        Click(items.BindingNavigatorMoveNextItem)
+        Application.DoEvents()
+        items.SaveToolStripButton.PerformClick()
+        Dim juice As Integer = CInt(Query("SELECT pk_items FROM tbl_items WHERE Barcode = '444'").Rows(0)(0))
         For Each file As String In files
             AnswerOpenDialog(file)
             items.Button1.PerformClick()
         Next
-        Assert.Equal(New Object() {files(0), "image", "itemform", "", tea, ""}, Query("SELECT fileaddress, filetype, file_form, file_record, fk_record, remarks FROM tbl_file_address ORDER BY pkfiladdress").Rows(0).ItemArray)
+        Assert.Equal(New Object() {files(0), "image", "itemform", "", juice, ""}, Query("SELECT fileaddress, filetype, file_form, file_record, fk_record, remarks FROM tbl_file_address ORDER BY pkfiladdress").Rows(0).ItemArray)
 
         Dim copies As List(Of Control) = items.DataRepeater1.Controls.Cast(Of Control)().ToList()
         Assert.Equal(files, copies.Select(Function(c) c.Controls.OfType(Of PictureBox)().Single().ImageLocation))
@@ -81,7 +94,7 @@ Public Class ItemsTests
         items.SaveToolStripButton.PerformClick()
         Assert.Equal(New Object() {"", "label side"}, Query("SELECT remarks FROM tbl_file_address ORDER BY pkfiladdress").Rows.Cast(Of DataRow)().Select(Function(r) r(0)))
 
-        items.TblitemsBindingSource.Position = 1
+        items.TblitemsBindingSource.Position = 0
         Assert.Empty(items.DataRepeater1.Controls)
     End Sub
 

@@ -10,7 +10,11 @@ Public Class Form1
     End Function
 
     Private Sub Tbl_catsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Tbl_catsBindingSource.ListChanged
-        MoveToAddedRow(sender, e)
+        FollowListChange(sender, e)
+    End Sub
+
+    Private Sub Tbl_catsBindingNavigator_ItemClicked(ByVal sender As Object, ByVal e As ToolStripItemClickedEventArgs) Handles Tbl_catsBindingNavigator.ItemClicked
+        Me.Validate()
     End Sub
 
 

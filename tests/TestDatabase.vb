@@ -46,7 +46,7 @@ Public MustInherit Class TestDatabase
         Return CInt(Query("SELECT MAX(pk_items) FROM tbl_items").Rows(0)(0))
     End Function
 
-    ' Raises a control's event the way a user's key or the drop-down arrow does.
+    ' Raises a control's event the way the drop-down arrow does.
     Protected Shared Sub Raise(ByVal control As Control, ByVal onEvent As String, ByVal e As EventArgs)
         control.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {e})
     End Sub
@@ -60,7 +60,7 @@ Public MustInherit Class TestDatabase
         If msg = &H100 Then Send(control, &H102, wParam, lParam)
     End Sub
 
-    ' Presses keys in the focused control, as the keyboard does.
+    ' Presses keys in a control, as the keyboard does.
     Protected Shared Sub Press(ByVal control As Control, ByVal ParamArray keys() As Keys)
         For Each key As Keys In keys
             Send(control, &H100, key, 0)

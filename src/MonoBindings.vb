@@ -23,6 +23,9 @@ Module MonoBindings
     ' a blank row: a Reset, once the grid is done with the event at hand, builds the grid's rows again.
     ' And when the current row changes (as a grid cell is committed), Mono's CurrencyManager does not show its
     ' new values in the bound controls: they are read here.
+    ' And when the list is reset, Mono's CurrencyManager begins an edit of the current row that lasts until another
+    ' row is current, and a cell committed to it raises no ItemChanged, so its box keeps the old value to write
+    ' back: that edit is ended here.
     Friend Sub FollowListChange(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         Dim source As BindingSource = sender
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
@@ -31,6 +34,8 @@ Module MonoBindings
             For Each b As Binding In source.CurrencyManager.Bindings
                 b.ReadValue()
             Next
+        ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.Reset Then
+            source.CurrencyManager.EndCurrentEdit()
         End If
     End Sub
 

@@ -39,11 +39,12 @@ Public Class DataFormsTests
         grid.EditingControl.Text = text
     End Sub
 
-    ' The second row's cell edited and left with Enter, then the first row's edited and Save clicked while in it.
+    ' On a form just shown, the first row's cell edited and left with Enter, then the second row's edited and Save
+    ' clicked while in it.
     Private Shared Sub EditCellsAndSave(ByVal grid As DataGridView, ByVal save As ToolStripItem, ByVal first As String, ByVal second As String)
-        EditCell(grid, 1, second)
-        Press(grid.EditingControl, Keys.Return)
         EditCell(grid, 0, first)
+        Press(grid.EditingControl, Keys.Return)
+        EditCell(grid, 1, second)
         Click(save)
     End Sub
 

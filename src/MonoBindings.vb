@@ -23,13 +23,22 @@ Module MonoBindings
     ' a blank row: a Reset, once the grid is done with the event at hand, builds the grid's rows again.
     ' And when the current row changes (as a grid cell is committed), Mono's CurrencyManager does not show its
     ' new values in the bound controls: they are read here.
+    ' A row added is not in its table until it is committed, so a value written to it raises no ItemChanged:
+    ' its bound controls read it when the value changes, and do not write their old value back over a grid cell.
     ' And when the list is reset, Mono's CurrencyManager begins an edit of the current row that lasts until another
     ' row is current, and a cell committed to it raises no ItemChanged, so its box keeps the old value to write
     ' back: that edit is ended here.
     Friend Sub FollowListChange(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         Dim source As BindingSource = sender
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
-            If source(e.NewIndex).IsNew Then source.Position = e.NewIndex Else Threading.SynchronizationContext.Current.Post(Sub(state) source.ResetBindings(False), Nothing)
+            If source(e.NewIndex).IsNew Then
+                source.Position = e.NewIndex
+                For Each b As Binding In source.CurrencyManager.Bindings
+                    System.ComponentModel.TypeDescriptor.GetProperties(source.Current)(b.BindingMemberInfo.BindingField).AddValueChanged(source.Current, Sub(row, args) If row Is source.Current Then b.ReadValue())
+                Next
+            Else
+                Threading.SynchronizationContext.Current.Post(Sub(state) source.ResetBindings(False), Nothing)
+            End If
         ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged AndAlso e.NewIndex = source.Position Then
             For Each b As Binding In source.CurrencyManager.Bindings
                 b.ReadValue()

@@ -56,6 +56,12 @@ Public Class DataFormsTests
         cats.Show()
         EditCellsAndSave(cats.Tbl_catsDataGridView, cats.Tbl_catsBindingNavigatorSaveItem, "Tea", "Sweets")
         Assert.Equal({"Tea", "Sweets"}, Categories())
+        ' A row added with Add new, its cell typed into and left with Enter.
+        Click(cats.BindingNavigatorAddNewItem)
+        EditCell(cats.Tbl_catsDataGridView, 2, "Nuts")
+        Press(cats.Tbl_catsDataGridView.EditingControl, Keys.Return)
+        Click(cats.Tbl_catsBindingNavigatorSaveItem)
+        Assert.Equal({"Tea", "Sweets", "Nuts"}, Categories())
         Dim vendors As New frm_vendors()
         vendors.Show()
         EditCellsAndSave(vendors.Tbl_vendorsDataGridView, vendors.Tbl_vendorsBindingNavigatorSaveItem, "Nile", "Delta")

@@ -51,8 +51,11 @@ Public Class frm_POS
             Dim dt As jaldalio_DBDataSet.tbl_itemsDataTable = ad.GetDataByBarcode(TextBox1.Text)
             R1 = dt.Rows(0)
             If dt.Rows.Count = 0 Then Exit Sub
-        Catch ex As Exception
+        Catch ex As IndexOutOfRangeException
             Label3.Text = "رقم الباركود خطأ"
+            Exit Sub
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
             Exit Sub
         End Try
 
@@ -95,7 +98,8 @@ Public Class frm_POS
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        If Tbl_trasactions_salesDataGridView.SelectedRows.Count = 0 Then Exit Sub
+        ' The blank new-entry row is no line, and cannot be removed.
+        If Tbl_trasactions_salesDataGridView.SelectedRows.Count = 0 OrElse Tbl_trasactions_salesDataGridView.SelectedRows(0).IsNewRow Then Exit Sub
         Tbl_trasactions_salesDataGridView.Rows.Remove(Tbl_trasactions_salesDataGridView.SelectedRows(0))
         ShowTotal()
 
@@ -103,14 +107,18 @@ Public Class frm_POS
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Dim ad_postrans As New jaldalio.jaldalio_DBDataSetTableAdapters.tbl_ReciptsTableAdapter
         Try
-            Dim ad_postrans As New jaldalio.jaldalio_DBDataSetTableAdapters.tbl_ReciptsTableAdapter
+            ' The receipt and its lines are written in one transaction, so a failed line leaves none of them.
+            ad_postrans.Connection.Open()
+            Dim tr As IDbTransaction = ad_postrans.Connection.BeginTransaction()
             ad_postrans.Insert(Now, TextBox4.Text, "", "Yes")
             ' The receipt row is inserted first so its id can be read back and used as the parent
             ' key of every detail line.
             Dim lastre As DataRow = ad_postrans.GetDataBy_last.Rows(0)
             Dim Lrhr As Integer = lastre("Lastre")
             Dim ad_postransDetails As New jaldalio.jaldalio_DBDataSetTableAdapters.tbl_ReciptDetailsTableAdapter
+            ad_postransDetails.Connection = ad_postrans.Connection
             Dim i As Integer
 
             ' The grid keeps a blank new-entry row last while AllowUserToAddRows is at its
@@ -120,6 +128,7 @@ Public Class frm_POS
                       Tbl_trasactions_salesDataGridView.Rows(i).Cells("buyprice").Value, Lrhr, Tbl_trasactions_salesDataGridView.Rows(i).Cells("fkitems").Value)
 
             Next
+            tr.Commit()
             ' The grid is cleared only after every line is inserted; a failed insert keeps it for
             ' another try.
             Tbl_trasactions_salesDataGridView.Rows.Clear()
@@ -128,6 +137,9 @@ Public Class frm_POS
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+        Finally
+            ' Closing rolls back a save that failed.
+            ad_postrans.Connection.Close()
         End Try
 
 

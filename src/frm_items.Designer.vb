@@ -431,7 +431,7 @@ Partial Class frm_Items
         '
         'RemarksTextBox
         '
-        Me.RemarksTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Tbl_file_addressBindingSource, "remarks", True))
+        Me.RemarksTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblitemstblfileaddressBindingSource, "remarks", True))
         Me.RemarksTextBox.Location = New System.Drawing.Point(7, 124)
         Me.RemarksTextBox.Name = "RemarksTextBox"
         Me.RemarksTextBox.Size = New System.Drawing.Size(116, 20)
@@ -444,7 +444,7 @@ Partial Class frm_Items
         '
         'FileaddressPictureBox1
         '
-        Me.FileaddressPictureBox1.DataBindings.Add(New System.Windows.Forms.Binding("ImageLocation", Me.Tbl_file_addressBindingSource, "fileaddress", True))
+        Me.FileaddressPictureBox1.DataBindings.Add(New System.Windows.Forms.Binding("ImageLocation", Me.TblitemstblfileaddressBindingSource, "fileaddress", True))
         Me.FileaddressPictureBox1.Location = New System.Drawing.Point(3, 3)
         Me.FileaddressPictureBox1.Name = "FileaddressPictureBox1"
         Me.FileaddressPictureBox1.Size = New System.Drawing.Size(127, 99)

@@ -55,7 +55,8 @@ Public Class frm_Items
         Dim idx As Object
         Dim ta As New jaldalio.jaldalio_DBDataSetTableAdapters.tbl_file_addressTableAdapter
 
-        ' Requires a current item row.
+        ' Requires a current item row; with no items there is none to attach the file to.
+        If Me.TblitemsBindingSource.Current Is Nothing Then Exit Sub
         drv = CType(Me.TblitemsBindingSource.Current, DataRowView).Row
         idx = drv.pk_items
         ' A negative key marks an item added but not yet saved. Refilling loads its database key,

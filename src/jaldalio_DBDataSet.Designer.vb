@@ -1549,11 +1549,16 @@ Namespace jaldalio_DBDataSetTableAdapters
             Me.Adapter.InsertCommand.Parameters(1).Value = ReciptTotal
             Me.Adapter.InsertCommand.Parameters(2).Value = TableNo
             Me.Adapter.InsertCommand.Parameters(3).Value = Paid
-            Me.Connection.Open
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Connection.State
+            If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                Me.Connection.Open
+            End If
             Try 
                 Return Me.Adapter.InsertCommand.ExecuteNonQuery
             Finally
-                Me.Connection.Close
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Connection.Close
+                End If
             End Try
         End Function
         
@@ -1594,13 +1599,25 @@ Namespace jaldalio_DBDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Friend ReadOnly Property Connection() As Global.Mono.Data.Sqlite.SqliteConnection
+        Friend Property Connection() As Global.Mono.Data.Sqlite.SqliteConnection
             Get
                 If (Me._connection Is Nothing) Then
                     Me.InitConnection
                 End If
                 Return Me._connection
             End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+            End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1665,11 +1682,16 @@ Namespace jaldalio_DBDataSetTableAdapters
             Me.Adapter.InsertCommand.Parameters(3).Value = ItemBuyPrice
             Me.Adapter.InsertCommand.Parameters(4).Value = fk_receipt
             Me.Adapter.InsertCommand.Parameters(5).Value = fk_Item
-            Me.Connection.Open
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Connection.State
+            If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                Me.Connection.Open
+            End If
             Try 
                 Return Me.Adapter.InsertCommand.ExecuteNonQuery
             Finally
-                Me.Connection.Close
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Connection.Close
+                End If
             End Try
         End Function
         

@@ -44,16 +44,11 @@ Public Class ItemsTests
 
     ' Answers the next open-file dialog as a user does: the file's path typed into its name box, then Open.
     Private Shared Sub AnswerOpenDialog(ByVal file As String)
-        Dim timer As New Timer() With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
-                                   If dialog Is Nothing Then Return
-                                   timer.Dispose()
-                                   Dim controls As List(Of Control) = AllControls(dialog)
-                                   controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                                   controls.OfType(Of Button)().First(Function(b) b.Text.Contains("Open")).PerformClick()
-                               End Sub
-        timer.Start()
+        AnswerDialog(Sub(dialog)
+                         Dim controls As List(Of Control) = AllControls(dialog)
+                         controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                         controls.OfType(Of Button)().First(Function(b) b.Text.Contains("Open")).PerformClick()
+                     End Sub)
     End Sub
 
     Private Shared Function AllControls(ByVal parent As Control) As List(Of Control)
@@ -62,7 +57,6 @@ Public Class ItemsTests
 
     <Fact>
     Public Sub UploadedImagesShowSideBySideUnderTheirItemAndARemarkTypedUnderOneIsSaved()
-        AddItem("222", "Milk", "4", 3)
         Dim files As New List(Of String)
         For Each name As String In {"a.png", "b.png"}
             files.Add(Path.Combine(folder, name))
@@ -70,7 +64,13 @@ Public Class ItemsTests
                 picture.Save(files.Last(), Drawing.Imaging.ImageFormat.Png)
             End Using
         Next
+        ' With no items yet, there is no item to attach a file to, and nothing is stored.
         Dim items As frm_Items = OpenItems()
+        AnswerOpenDialog(files(0))
+        items.Button1.PerformClick()
+        items.Close()
+        AddItem("222", "Milk", "4", 3)
+        items = OpenItems()
         items.BindingNavigatorAddNewItem.PerformClick()
         Type(items.BarcodeTextBox, "444")
         Type(items.Item_DescriptionTextBox, "Juice")

@@ -60,6 +60,14 @@ Public Class PosTests
         pos.TextBox1.Text = "111"
         pos.TextBox1.Text = "111"
         pos.TextBox1.Text = "222"
+        ' A quantity mistyped in the last line fails the save there: nothing of it is kept, and the save
+        ' tried again once it is mended writes the receipt once.
+        pos.Tbl_trasactions_salesDataGridView.Rows(1).Cells("QTY").Value = "one"
+        AnswerDialog(Sub(message) message.Close())
+        pos.Button3.PerformClick()
+        Assert.Equal(1, Query("SELECT * FROM tbl_Recipts").Rows.Count)
+        Assert.Equal(0, Query("SELECT * FROM tbl_ReciptDetails").Rows.Count)
+        pos.Tbl_trasactions_salesDataGridView.Rows(1).Cells("QTY").Value = 1
         Press(pos.TextBox1, Keys.Space)
 
         Dim receipt As DataRow = Query("SELECT ReciptID, ReciptDate, ReciptTotal, TableNo, Paid FROM tbl_Recipts WHERE ReciptID > 1").Rows.Cast(Of DataRow)().Single()

@@ -75,6 +75,18 @@ Public MustInherit Class TestDatabase
         Next
     End Sub
 
+    ' Hands the next modal dialog, once it shows, to answer, which answers it as a user does.
+    Protected Shared Sub AnswerDialog(ByVal answer As Action(Of Form))
+        Dim timer As New Timer() With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                   If dialog Is Nothing Then Return
+                                   timer.Dispose()
+                                   answer(dialog)
+                               End Sub
+        timer.Start()
+    End Sub
+
     ' Types into a box as a user does: with the focus in it, the form's Validate writes the text to its row.
     Protected Shared Sub Type(ByVal box As Control, ByVal text As String)
         box.Focus()

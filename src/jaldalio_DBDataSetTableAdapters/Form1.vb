@@ -24,9 +24,11 @@ Public Class Form1
         Dim Tbl_file_addressDatatable As jaldalio.jaldalio_DBDataSet.tbl_file_addressDataTable = Tbl_file_addressTableAdapter.GetData
         Dim aString As String
 
+        If Tbl_file_addressDatatable.Rows.Count = 0 Then Exit Sub
         aString = Tbl_file_addressDatatable.Rows(0).Item("fileaddress")
         Dim Column2 As New DataGridViewImageColumn()
         Dim Iamge As Image = Image.FromFile(aString)
+        Iamge.Dispose()
         Column2.HeaderText = "Image"
         Column2.Name = "img"
 

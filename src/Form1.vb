@@ -22,15 +22,15 @@ Public Class Form1
 
         Dim Tbl_file_addressTableAdapter As New jaldalio_DBDataSetTableAdapters.tbl_file_addressTableAdapter
         Dim Tbl_file_addressDatatable As jaldalio.jaldalio_DBDataSet.tbl_file_addressDataTable = Tbl_file_addressTableAdapter.GetData
-        Dim aString As String
+        Dim fileAddress As String
 
         If Tbl_file_addressDatatable.Rows.Count = 0 Then Exit Sub
-        aString = Tbl_file_addressDatatable.Rows(0).Item("fileaddress")
-        Dim Column2 As New DataGridViewImageColumn()
-        Dim Iamge As Image = Image.FromFile(aString)
-        Iamge.Dispose()
-        Column2.HeaderText = "Image"
-        Column2.Name = "img"
+        fileAddress = Tbl_file_addressDatatable.Rows(0).Item("fileaddress")
+        Dim imageColumn As New DataGridViewImageColumn()
+        Dim picture As Image = Image.FromFile(fileAddress)
+        picture.Dispose()
+        imageColumn.HeaderText = "Image"
+        imageColumn.Name = "img"
 
 
     End Sub

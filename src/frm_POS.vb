@@ -3,7 +3,7 @@ Public Class frm_POS
     Dim FR1 As jaldalio_DBDataSet.tbl_itemsRow
 
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        If e.KeyChar = Chr(13) Then Button1_Click(Nothing, Nothing)
+        If e.KeyChar = ControlChars.Cr Then Button1_Click(Nothing, Nothing)
         If e.KeyChar = Chr(32) Then Button3_Click(Nothing, Nothing) : e.Handled = True
 
     End Sub
@@ -116,7 +116,7 @@ Public Class frm_POS
             ' The receipt row is inserted first so its id can be read back and used as the parent
             ' key of every detail line.
             Dim lastre As DataRow = ad_postrans.GetDataBy_last.Rows(0)
-            Dim Lrhr As Integer = lastre("Lastre")
+            Dim reciptID As Integer = lastre("Lastre")
             Dim ad_postransDetails As New jaldalio.jaldalio_DBDataSetTableAdapters.tbl_ReciptDetailsTableAdapter
             ad_postransDetails.Connection = ad_postrans.Connection
             Dim i As Integer
@@ -125,7 +125,7 @@ Public Class frm_POS
             ' default, so stopping at RowCount - 2 leaves it out of the saved lines.
             For i = 0 To Tbl_trasactions_salesDataGridView.RowCount - 2
                 ad_postransDetails.Insert(Tbl_trasactions_salesDataGridView.Rows(i).Cells("barcode").Value, Tbl_trasactions_salesDataGridView.Rows(i).Cells("QTY").Value, Tbl_trasactions_salesDataGridView.Rows(i).Cells("selling_price").Value, _
-                      Tbl_trasactions_salesDataGridView.Rows(i).Cells("buyprice").Value, Lrhr, Tbl_trasactions_salesDataGridView.Rows(i).Cells("fkitems").Value)
+                      Tbl_trasactions_salesDataGridView.Rows(i).Cells("buyprice").Value, reciptID, Tbl_trasactions_salesDataGridView.Rows(i).Cells("fkitems").Value)
 
             Next
             tr.Commit()

@@ -48,32 +48,32 @@ Public Class frm_Items
         Dim P As String = O.FileName
 
         'current row
-        Dim drv As jaldalio_DBDataSet.tbl_itemsRow
+        Dim itemRow As jaldalio_DBDataSet.tbl_itemsRow
 
 
         'pk
-        Dim idx As Object
+        Dim itemKey As Object
         Dim ta As New jaldalio.jaldalio_DBDataSetTableAdapters.tbl_file_addressTableAdapter
 
         ' Requires a current item row; with no items there is none to attach the file to.
         If Me.TblitemsBindingSource.Current Is Nothing Then Exit Sub
-        drv = CType(Me.TblitemsBindingSource.Current, DataRowView).Row
-        idx = drv.pk_items
+        itemRow = CType(Me.TblitemsBindingSource.Current, DataRowView).Row
+        itemKey = itemRow.pk_items
         ' A negative key marks an item added but not yet saved. Refilling loads its database key,
         ' and MoveLast assumes the saved row is last in fill order.
-        If drv.pk_items < 0 Then
+        If itemRow.pk_items < 0 Then
             'fill grid by the saved record and move pointer to last position
 
             Me.Tbl_itemsTableAdapter.Fill(Me.Jaldalio_DBDataSet.tbl_items)
             Me.TblitemsBindingSource.MoveLast()
         End If
 
-        drv = CType(Me.TblitemsBindingSource.Current, DataRowView).Row
-        idx = drv.pk_items
+        itemRow = CType(Me.TblitemsBindingSource.Current, DataRowView).Row
+        itemKey = itemRow.pk_items
 
         ' The insert goes straight to the database, not the DataSet, so the fill below is what
         ' makes the new thumbnail appear.
-        ta.Insert(P, "image", "itemform", "", idx, "")
+        ta.Insert(P, "image", "itemform", "", itemKey, "")
 
         Me.Tbl_file_addressTableAdapter.Fill(Me.Jaldalio_DBDataSet.tbl_file_address)
 
